@@ -45,7 +45,7 @@ Public Class futterwerkstoff_1
         neu.Show()
     End Sub
 
-    Private Sub Label31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label31.Click
         Me.Close()
         Dim neu As New futterwerkstoff
         neu.Show()

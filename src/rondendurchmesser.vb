@@ -150,7 +150,7 @@ Partial Public Class rondendurchmesser
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub Button11_Click(sender As System.Object, e As System.EventArgs) 'Gewichte zu Drehmesser
+    Private Sub Button11_Click(sender As System.Object, e As System.EventArgs) Handles Button11.Click 'Gewichte zu Drehmesser
 
         Dim d1 As Double
         Dim d2 As Double
@@ -737,7 +737,7 @@ Partial Public Class rondendurchmesser
 
         If Label40.Text = 0 Then
             Label95.Text = "0.00"
-            Label105.Text = "0.00"
+            Label103.Text = "0.00"
             Label285.Text = "0.00"
             Label286.Text = "0.00"
 
