@@ -1,0 +1,61 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Shows pages and clicks their controls as a user would. Under Mono, PerformClick does nothing on a
+''' form that is not shown, so every page is shown first.
+''' </summary>
+Module Hilfen
+
+    Function Zeigen(Of T As {Form, New})() As T
+        Dim f As New T
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>Clicks a button with PerformClick, and any other control through its Click event.</summary>
+    Sub Klick(ByVal c As Control)
+        If TypeOf c Is Button Then
+            DirectCast(c, Button).PerformClick()
+        Else
+            GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
+        End If
+        Application.DoEvents()
+    End Sub
+
+    Function Sichtbar(ByVal typ As Type) As Boolean
+        Return Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType() Is typ AndAlso f.Visible)
+    End Function
+
+    Sub AlleSchliessen()
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Runs a step that shows a message box, closes the box, and returns its text (Nothing when no
+    ''' box came up).
+    ''' </summary>
+    Function Meldung(ByVal schritt As Action) As String
+        Dim text As String = Nothing
+        Dim uhr As New Timer With {.Interval = 100}
+        AddHandler uhr.Tick,
+            Sub()
+                For Each f In Application.OpenForms.Cast(Of Form).ToList()
+                    If f.GetType().Name = "MessageBoxForm" Then
+                        text = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
+                        uhr.Stop()
+                        f.Close()
+                    End If
+                Next
+            End Sub
+        uhr.Start()
+        schritt()
+        uhr.Dispose()
+        Return text
+    End Function
+End Module
