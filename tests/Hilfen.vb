@@ -25,6 +25,14 @@ Module Hilfen
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Types the characters into a box, one keystroke each, from its first position.</summary>
+    Sub Tippen(ByVal box As MaskedTextBox, ByVal zeichen As String)
+        Dim taste = GetType(MaskedTextBox).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic)
+        For Each z In zeichen
+            taste.Invoke(box, New Object() {New KeyPressEventArgs(z)})
+        Next
+    End Sub
+
     Function Sichtbar(ByVal typ As Type) As Boolean
         Return Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType() Is typ AndAlso f.Visible)
     End Function
@@ -54,8 +62,11 @@ Module Hilfen
                 Next
             End Sub
         uhr.Start()
-        schritt()
-        uhr.Dispose()
+        Try
+            schritt()
+        Finally
+            uhr.Dispose()
+        End Try
         Return text
     End Function
 End Module
