@@ -1,5 +1,3 @@
-Imports System.Drawing
-
 ''' <summary>The parabola through three points and its drawing, from the page's default points.</summary>
 Public Class ParabellTests
     Implements IDisposable
