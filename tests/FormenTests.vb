@@ -10,8 +10,7 @@ Public Class FormenTests
         Dim seiten = GetType(Form1).Assembly.GetTypes().Where(Function(t) t.IsSubclassOf(GetType(Form))).ToList()
         Assert.Equal(29, seiten.Count)
         For Each t In seiten
-            Dim seite As Form = Activator.CreateInstance(t)
-            seite.Show()
+            Dim seite = Zeigen(t)
             Assert.True(seite.Visible, t.Name)
             seite.Dispose()
         Next

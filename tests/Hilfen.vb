@@ -7,7 +7,11 @@
 Module Hilfen
 
     Function Zeigen(Of T As {Form, New})() As T
-        Dim f As New T
+        Return Zeigen(GetType(T))
+    End Function
+
+    Function Zeigen(ByVal typ As Type) As Form
+        Dim f As Form = Activator.CreateInstance(typ)
         f.Show()
         Application.DoEvents()
         Return f

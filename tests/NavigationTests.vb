@@ -61,9 +61,7 @@ Public Class NavigationTests
     <Fact>
     Public Sub JederWegOeffnetSeineSeite()
         For Each w In Wege()
-            Dim seite As Form = Activator.CreateInstance(w.Item1)
-            seite.Show()
-            Application.DoEvents()
+            Dim seite = Zeigen(w.Item1)
             Klick(seite.Controls.Find(w.Item2, True).Single())
             Dim name = w.Item1.Name & "." & w.Item2
             If w.Item3 IsNot Nothing Then Assert.True(Sichtbar(w.Item3), name)
