@@ -41,10 +41,12 @@ Public Class parabell
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' Text becomes Double by implicit conversion under the current culture. The comma defaults
-        ' such as "2,5" read as decimals only where comma is the decimal separator, and
-        ' non-numeric text throws.
+        ' such as "2,5" read as decimals only where comma is the decimal separator. An empty or
+        ' non-numeric box shows a message instead.
+        If Not Zahlen("Fehlerhafte Eingabe!", TextBox1, TextBox3, TextBox4, TextBox5, TextBox6, TextBox8, TextBox9, TextBox10,
+                      TextBox11, TextBox12, TextBox13, TextBox14, TextBox15, TextBox16, TextBox17) Then Exit Sub
         xnull1 = TextBox1.Text
-        If ynull1 = "0" Then TextBox1.Text = "0"
+        If ynull1 = "0" Then TextBox2.Text = "0"
         Label46.Text = Format(ynull1, "####0.00000")
         xeins1 = TextBox3.Text
         yeins1 = TextBox4.Text
@@ -69,7 +71,8 @@ Public Class parabell
         ' (1; 0.75) and (2.5; 4). Equal x for both points makes N1 = N2 and b NaN.
         b = (M2 - M1) / (N2 - N1)
         a = M2 - b * N2
-        c = xnull1
+        ' c makes the curve meet point zero, whose height ynull1 stays 0.
+        c = ynull1 - a * xnull1 * xnull1 - b * xnull1
         Label31.Text = Format(a, "####0.00000")
         Label32.Text = Format(b, "####0.00000")
         Label33.Text = Format(c, "####0.00000")
@@ -142,6 +145,7 @@ Public Class parabell
         GrafikFun.DrawLine(Stiftschwarz, 700, 100, 700, 700)  'Linie y-Achse
         GrafikFun.DrawLine(Stiftschwarz, 700, 700, 1000, 700)  'Linie x-Achse
         ' hier zwischen Bezier-Kurve zeichnen 
+        GrafikFun.Dispose()
         GrafikFun = Me.CreateGraphics()
         Dim stiftPink As New Pen(Color.DeepPink)
         Dim stiftHimmel As New Pen(Color.DeepSkyBlue)
@@ -150,6 +154,11 @@ Public Class parabell
         GrafikFun.DrawBezier(stiftPink, 750, 150, 760, 240, 800, 600, 950, 620)
         Dim stiftgreen As New Pen(Color.DarkSeaGreen)
         GrafikFun.DrawBezier(stiftgreen, 950, 670, 800, 660, 760, 290, 750, 200)
+        GrafikFun.Dispose()
+        Stiftschwarz.Dispose()
+        stiftPink.Dispose()
+        stiftHimmel.Dispose()
+        stiftgreen.Dispose()
 
     End Sub
 End Class

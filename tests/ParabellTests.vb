@@ -15,6 +15,22 @@ Public Class ParabellTests
         Assert.Equal("0,75000", seite.Label62.Text)
         Assert.Equal("4,00000", seite.Label63.Text)
         Assert.Equal("15,08333", seite.Label64.Text)
+
+        ' y = x² + x - 2 through (1; 0), (2; 4) and (3; 10); point zero keeps its x for the next run.
+        seite.TextBox1.Text = "1"
+        seite.TextBox3.Text = "2"
+        seite.TextBox4.Text = "4"
+        seite.TextBox5.Text = "3"
+        seite.TextBox6.Text = "10"
+        Klick(seite.Button4)
+        Klick(seite.Button4)
+        Assert.Equal("1", seite.TextBox1.Text)
+        Assert.Equal({"1,00000", "1,00000", "-2,00000"}, {seite.Label31.Text, seite.Label32.Text, seite.Label33.Text})
+        Assert.Equal({"6,75000", "28,00000"}, {seite.Label63.Text, seite.Label64.Text})
+
+        seite.TextBox4.Text = ""
+        Assert.Equal("Fehlerhafte Eingabe!", Meldung(Sub() Klick(seite.Button4)))
+        Assert.Equal("-2,00000", seite.Label33.Text)
     End Sub
 
     ''' <summary>The colour on screen at a point of the page, where the drawing's y axis runs.</summary>
