@@ -328,7 +328,7 @@ Partial Class rollendrehzahl
         'MTBox3
         '
         Me.MTBox3.Location = New System.Drawing.Point(207, 131)
-        Me.MTBox3.Mask = "###0,000"
+        Me.MTBox3.Mask = "###0.000"
         Me.MTBox3.Name = "MTBox3"
         Me.MTBox3.Size = New System.Drawing.Size(88, 26)
         Me.MTBox3.TabIndex = 29

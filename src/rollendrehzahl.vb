@@ -24,8 +24,10 @@ Public Class rollendrehzahl
     Dim dr21, dr22 As Double
     Dim n As String
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        ' Text is converted to Double implicitly. An empty or non-numeric box raises
-        ' InvalidCastException here, before any label changes.
+        ' Text is converted to Double implicitly. An empty, incomplete or non-numeric box shows a
+        ' message instead, before any label changes.
+        If Not (Zahlen("Fehlerhafte Eingabe!, bitte Spindeldrehzahl neu eingeben!", MTBox2) AndAlso
+                Zahlen("Fehlerhafte Eingabe!, bitte Durchmesser neu eingeben!", MTBox1, MTBox3)) Then Exit Sub
         spd1 = MTBox2.Text
         Label65.Visible = True
         Label67.Visible = True
@@ -74,6 +76,8 @@ Public Class rollendrehzahl
     Dim schnittgeschw21 As Double
     Dim schnittgeschw211 As String = Nothing
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        If Not (Zahlen("Fehlerhafte Eingabe!, bitte Spindeldrehzahl neu eingeben!", MTextBox1) AndAlso
+                Zahlen("Fehlerhafte Eingabe!, bitte Durchmesser neu eingeben!", MTextBox2, MTextBox3, MTextBox4)) Then Exit Sub
         spd2 = MTextBox1.Text
         Label69.Visible = True
         Label70.Visible = True
@@ -131,6 +135,8 @@ Public Class rollendrehzahl
     ''' Label41-59, roller speeds to Label101-119.
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        If Not (Zahlen("Fehlerhafte Eingabe!, bitte Spindeldrehzahl neu eingeben!", MTextBox1) AndAlso
+                Zahlen("Fehlerhafte Eingabe!, bitte Durchmesser neu eingeben!", MTextBox2, MTextBox3, MTextBox4)) Then Exit Sub
 
         Label69.Visible = False
         Label70.Visible = False
@@ -326,8 +332,8 @@ Public Class rollendrehzahl
     ''' and the echo labels end up hidden either way.
     ''' </summary>
     Private Sub MTBox2_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs) Handles MTBox2.MaskInputRejected
-        spd1 = MTBox2.Text
-        ' This converts the partial text, so an empty box throws here before any message is shown.
+        ' Partial text that is no number counts as 0, so the message still shows.
+        If IsNumeric(MTBox2.Text) Then spd1 = MTBox2.Text Else spd1 = 0
         If spd1 <= 0 Then
             MsgBox("Fehlerhafte Eingabe!, bitte Spindeldrehzahl neu eingeben!")
         Else
@@ -343,7 +349,7 @@ Public Class rollendrehzahl
     End Sub
     Private dr211, dr212 As Double
     Private Sub MTBox1_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs) Handles MTBox1.MaskInputRejected
-        da1 = MTBox1.Text
+        If IsNumeric(MTBox1.Text) Then da1 = MTBox1.Text Else da1 = 0
         If da1 <= 0 Then
             MsgBox("Fehlerhafte Eingabe!, bitte Durchmesser neu eingeben!")
         Else
@@ -357,7 +363,7 @@ Public Class rollendrehzahl
     End Sub
 
     Private Sub MTBox3_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs) Handles MTBox3.MaskInputRejected
-        rd1 = MTBox3.Text
+        If IsNumeric(MTBox3.Text) Then rd1 = MTBox3.Text Else rd1 = 0
         If rd1 <= 0 Then
             MsgBox("Fehlerhafte Eingabe!, bitte Durchmesser neu eingeben!")
         Else

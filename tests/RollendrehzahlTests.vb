@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Surface and roller speeds. The masks take digits from the left: "###000" is a whole number,
-''' "###00.000" has three decimals and "###0,000" a thousands separator.
+''' "###00.000" and "###0.000" have three decimals.
 ''' </summary>
 Public Class RollendrehzahlTests
     Implements IDisposable
@@ -23,7 +23,7 @@ Public Class RollendrehzahlTests
     Public Sub RollendrehzahlEinesDurchmessers()
         Tippen(seite.MTBox2, "001000")
         Tippen(seite.MTBox1, "00100000")
-        Tippen(seite.MTBox3, "0000050")
+        Tippen(seite.MTBox3, "0050000")
         Klick(seite.Button3)
         Assert.Equal({"1000,000", "100,000", "50,000"}, {seite.Label67.Text, seite.Label68.Text, seite.Label81.Text})
         Assert.True(seite.Label81.Visible)
@@ -54,7 +54,7 @@ Public Class RollendrehzahlTests
     <Fact>
     Public Sub AbgewieseneTasteMeldetFehlerhafteEingabe()
         Dim faelle = {Tuple.Create(seite.MTBox1, "00100000", "Durchmesser"), Tuple.Create(seite.MTBox2, "001000", "Spindeldrehzahl"),
-                      Tuple.Create(seite.MTBox3, "0000050", "Durchmesser")}
+                      Tuple.Create(seite.MTBox3, "0050000", "Durchmesser")}
         For Each fall In faelle
             Tippen(fall.Item1, fall.Item2)
             Dim text = Meldung(Sub() Tippen(fall.Item1, "a"))
@@ -67,8 +67,22 @@ Public Class RollendrehzahlTests
     End Sub
 
     <Fact>
+    Public Sub BerechnungMitLeeremOderHalbemFeldMeldetFehlerhafteEingabe()
+        Assert.Equal("Fehlerhafte Eingabe!, bitte Spindeldrehzahl neu eingeben!", Meldung(Sub() Klick(seite.Button3)))
+        Tippen(seite.MTBox2, "001000")
+        Tippen(seite.MTBox1, "001")
+        Assert.Equal("Fehlerhafte Eingabe!, bitte Durchmesser neu eingeben!", Meldung(Sub() Klick(seite.Button3)))
+        Assert.Equal("Drehzahl leer", seite.Label77.Text)
+        Tippen(seite.MTextBox1, "001000")
+        For Each knopf In {seite.Button4, seite.Button5}
+            Assert.Equal("Fehlerhafte Eingabe!, bitte Durchmesser neu eingeben!", Meldung(Sub() Klick(knopf)))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub AbgewieseneTasteNachNullZeigtKeinenWert()
         For Each fall In {Tuple.Create(seite.MTBox1, "00000000"), Tuple.Create(seite.MTBox2, "000000"), Tuple.Create(seite.MTBox3, "0000000")}
+            Assert.StartsWith("Fehlerhafte Eingabe!", Meldung(Sub() Tippen(fall.Item1, "a")))
             Tippen(fall.Item1, fall.Item2)
             Assert.StartsWith("Fehlerhafte Eingabe!", Meldung(Sub() Tippen(fall.Item1, "a")))
         Next
