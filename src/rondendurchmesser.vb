@@ -47,8 +47,9 @@ Partial Public Class rondendurchmesser
         Dim d2 As Double 'Blechgewicht pro Dicke
         Dim d3 As Double 'Preis pon pro Stück
         ' Text box values convert to Double implicitly, using the current culture. Empty or
-        ' non-numeric text throws InvalidCastException, so every input needs a number before the
+        ' non-numeric text shows a message instead, so every input needs a number before the
         ' click.
+        If Not Zahlen("Fehlerhafte Eingabe!", TextBox10, TextBox27) Then Exit Sub
         d = TextBox10.Text
         d3 = TextBox27.Text
         Label351.Text = Format(d3, "####0.#")
@@ -98,6 +99,7 @@ Partial Public Class rondendurchmesser
         Dim d4 As Double
         Dim d5 As Double
 
+        If Not Zahlen("Fehlerhafte Eingabe!", TextBox20, TextBox21, TextBox28) Then Exit Sub
         d1 = TextBox20.Text
 
         d = TextBox21.Text
@@ -109,7 +111,7 @@ Partial Public Class rondendurchmesser
 
         'Gewicht
 
-        a1 = 22 * (d1 * d1 - d * d) / 88
+        a1 = 22 * (d1 * d1 - d * d) / 28
 
         'Preis
 
@@ -123,7 +125,7 @@ Partial Public Class rondendurchmesser
         d4 = (d1 - d) / 2
 
 
-        ' a1 uses 22/88, that is 22/7 over 4, for pi/4, so outer 200 and inner 100 give 7500.
+        ' a1 uses 22/28, that is 22/7 over 4, for pi/4, so outer 200 and inner 100 give 23571.4.
         ' Label141 keeps one decimal, so an area below 0.05 counts as zero in the check below.
         Label141.Text = Format(a1, "###0.0")
         Label142.Text = Format(a2, "###0.00")
@@ -226,8 +228,10 @@ Partial Public Class rondendurchmesser
 
         'Blechronde
 
+        If Not Zahlen("Fehlerhafte Eingabe!", TextBox13, TextBox14, TextBox15, TextBox16, TextBox18, TextBox19, TextBox33,
+                      TextBox34, TextBox35, TextBox36, TextBox37, TextBox38, TextBox39, TextBox40) Then Exit Sub
         d1 = CDbl(TextBox13.Text) + CDbl(TextBox14.Text) + CDbl(TextBox15.Text) + CDbl(TextBox16.Text) + CDbl(TextBox18.Text) + CDbl(TextBox19.Text) + CDbl(TextBox33.Text)
-        ' All seven boxes must hold numbers, because an empty box makes CDbl throw.
+        ' All seven boxes must hold numbers; otherwise the check above shows a message.
         TextBox17.Text = Format(d1, "####0.00")
 
         'Stahlblechringe
@@ -241,7 +245,7 @@ Partial Public Class rondendurchmesser
 
 
         'Drückt die Knöpfe frei wenn Sie auch wirklich gerechnet werden können.
-        If TextBox27.Text > 0.001 Then
+        If IsNumeric(TextBox27.Text) AndAlso TextBox27.Text > 0.001 Then
 
 
             ' This path is reached only when TextBox27 exceeds 0.001. Button8 and Button12 divide
@@ -252,7 +256,8 @@ Partial Public Class rondendurchmesser
             Label128.Text = d11
             Button12.Enabled = True
         Else
-            ' Without a thickness the message asks for it and the form closes.
+            ' Without a thickness, or with no number in its box, the message asks for it and the
+            ' form closes.
             MsgBox("Bitte Wandstärke bzw. Blechdicke s1 der Ronde eingben!")
             Me.Close()
 
@@ -265,6 +270,7 @@ Partial Public Class rondendurchmesser
 
     Private Sub Button15_Click(sender As System.Object, e As System.EventArgs) Handles Button15.Click 'In Tabelle 5 übertragen
 
+        If Not Zahlen("Fehlerhafte Eingabe!", TextBox11, Label119, Label128) Then Exit Sub
         Label176.Text = Label119.Text
         Label195.Text = Label69.Text
         Label202.Text = Label195.Text
@@ -413,6 +419,7 @@ Partial Public Class rondendurchmesser
 
         'Ausrechnen
 
+        If Not Zahlen("Fehlerhafte Eingabe!", TextBox25, TextBox26) Then Exit Sub
         d3 = TextBox25.Text
 
         'Zahl die ich vorher eingegeben habe um zu sehen in wieweit dies prozentual im Sortiment ist.
@@ -479,6 +486,7 @@ Partial Public Class rondendurchmesser
         Dim d As Double
         Dim d1 As Double
 
+        If Not Zahlen("Fehlerhafte Eingabe!", TextBox29, TextBox4, TextBox5) Then Exit Sub
         a3 = TextBox29.Text
 
         Label352.Text = Format(a3, "####0.#")
@@ -512,8 +520,8 @@ Partial Public Class rondendurchmesser
         If Label25.Text = 0 Then
             Label93.Text = "0.00"
             Label101.Text = "0.00"
-            Label318.Text = "0.00"
-            Label319.Text = "0.00"
+            Label275.Text = "0.00"
+            Label276.Text = "0.00"
 
         End If
 
@@ -533,6 +541,7 @@ Partial Public Class rondendurchmesser
 
         'Ausrechnen
 
+        If Not Zahlen("Fehlerhafte Eingabe!", TextBox30, TextBox1, TextBox3) Then Exit Sub
         d2 = TextBox30.Text
 
         Label353.Text = Format(d2, "####0.#")
@@ -595,10 +604,11 @@ Partial Public Class rondendurchmesser
         Dim d As Double
         Dim d2 As Double
 
+        If Not Zahlen("Fehlerhafte Eingabe!", TextBox22) Then Exit Sub
         d = TextBox22.Text
 
         ' TextBox24 gets half of d. Button14 reads it as its diameter, so that button needs this
-        ' one run first, or the empty text fails to convert.
+        ' one run first, or an empty box only shows a message.
         TextBox24.Text = Format(d / 2, "###0.#")
 
         ' A d of 10 gives 314.3.
@@ -624,6 +634,7 @@ Partial Public Class rondendurchmesser
         Dim d4 As Double
         Dim d5 As Double
 
+        If Not Zahlen("Fehlerhafte Eingabe!", TextBox32, TextBox23, TextBox24) Then Exit Sub
         d1 = TextBox32.Text
 
         Label356.Text = Format(d1, "####0.#")
@@ -698,6 +709,7 @@ Partial Public Class rondendurchmesser
         Dim d7 As Double
 
 
+        If Not Zahlen("Fehlerhafte Eingabe!", TextBox31, TextBox6, TextBox8, TextBox9) Then Exit Sub
         d7 = TextBox31.Text
 
         Label354.Text = Format(d7, "####0.#")
@@ -753,6 +765,7 @@ Partial Public Class rondendurchmesser
     Private Sub Button8_Click(sender As System.Object, e As System.EventArgs) Handles Button8.Click
         ' CStr(CDbl(...)) turns the formatted totals into plain number text for the comparison and
         ' root below. Non-numeric label text throws here.
+        If Not Zahlen("Fehlerhafte Eingabe!", TextBox27) Then Exit Sub
         TextBox44.Text = CStr(CDbl(Label311.Text))
         TextBox45.Text = CStr(CDbl(Label312.Text))
         Dim d4 As Double
@@ -779,12 +792,12 @@ Partial Public Class rondendurchmesser
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub Button12_Click(sender As System.Object, e As System.EventArgs) Handles Button12.Click
-        ' After this assignment TextBox43 names the same control as TextBox41, so the check and
-        ' root below read TextBox41's total.
-        TextBox43 = TextBox41
+        ' TextBox43 shows TextBox41's total, which the check and root below read.
+        TextBox43.Text = TextBox41.Text
         Dim d4 As Double
         Dim d3 As Double
 
+        If Not Zahlen("Fehlerhafte Eingabe!", TextBox27) Then Exit Sub
         d4 = TextBox27.Text
 
         'Rohdurchmser für Stahlbeichring

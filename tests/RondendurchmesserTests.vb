@@ -35,9 +35,9 @@ Public Class RondendurchmesserTests
         seite.TextBox21.Text = "100"
         seite.TextBox28.Text = "2"
         Klick(seite.Button18)
-        Assert.Equal({"7500,0", "75,00", "15000,0", "15,00", "50,0"},
+        Assert.Equal({"23571,4", "235,71", "47142,9", "47,14", "50,0"},
                      {seite.Label141.Text, seite.Label142.Text, seite.Label147.Text, seite.Label148.Text, seite.Label307.Text})
-        Assert.Equal({"7500,0", "75,00", "15000,0", "15,00"}, {seite.Label297.Text, seite.Label298.Text, seite.Label302.Text, seite.Label303.Text})
+        Assert.Equal({"23571,4", "235,71", "47142,9", "47,14"}, {seite.Label297.Text, seite.Label298.Text, seite.Label302.Text, seite.Label303.Text})
     End Sub
 
     <Fact>
@@ -106,12 +106,12 @@ Public Class RondendurchmesserTests
     Public Sub SummenUndUebernahmen()
         Assert.False(seite.Button8.Enabled)
         ZweiAbschnitteSummieren()
-        Assert.Equal({"15353,98", "153,54", "15353,98", "15,35"}, {seite.Label119.Text, seite.Label120.Text, seite.Label311.Text, seite.Label312.Text})
+        Assert.Equal({"31425,38", "314,25", "31425,38", "31,42"}, {seite.Label119.Text, seite.Label120.Text, seite.Label311.Text, seite.Label312.Text})
         Assert.Equal("1,50", seite.TextBox17.Text)
         Assert.Equal("150", seite.Label158.Text)
         Assert.Equal("78,54", seite.TextBox41.Text)
         Assert.Equal("78,54", seite.Label122.Text)
-        Assert.Equal("15353,98", seite.Label58.Text)
+        Assert.Equal("31425,38", seite.Label58.Text)
         Assert.Equal("78,54", seite.Label128.Text)
         Assert.True(seite.Button8.Enabled)
         Assert.True(seite.Button12.Enabled)
@@ -125,14 +125,35 @@ Public Class RondendurchmesserTests
               seite.Label95, seite.Label103, seite.Label285, seite.Label286,
               seite.Label171, seite.Label173, seite.Label290, seite.Label291)
         Assert.Equal("7853,98", seite.Label92.Text)
-        Assert.Equal("7500,0", seite.Label297.Text)
+        Assert.Equal("23571,4", seite.Label297.Text)
     End Sub
 
     <Fact>
     Public Sub SummenOhneWandstaerkeMeldenUndSchliessen()
-        Dim text = Meldung(Sub() Klick(seite.Button11))
-        Assert.Equal("Bitte Wandstärke bzw. Blechdicke s1 der Ronde eingben!", text)
-        Assert.True(seite.IsDisposed)
+        For Each s1 In {"0,001", ""}
+            Dim neu = Zeigen(Of rondendurchmesser)()
+            neu.TextBox27.Text = s1
+            Dim text = Meldung(Sub() Klick(neu.Button11))
+            Assert.Equal("Bitte Wandstärke bzw. Blechdicke s1 der Ronde eingben!", text)
+            Assert.True(neu.IsDisposed)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub LeeresFeldMeldetFehlerhafteEingabe()
+        Assert.Equal("Fehlerhafte Eingabe!", Meldung(Sub() Klick(seite.Button15)))
+        seite.TextBox27.Text = "1"
+        Klick(seite.Button11)
+        Dim faelle = {Tuple.Create(seite.Button7, seite.TextBox10), Tuple.Create(seite.Button18, seite.TextBox21), Tuple.Create(seite.Button11, seite.TextBox14),
+                      Tuple.Create(seite.Button11, seite.TextBox38), Tuple.Create(seite.Button16, seite.TextBox25), Tuple.Create(seite.Button19, seite.TextBox5),
+                      Tuple.Create(seite.Button20, seite.TextBox3), Tuple.Create(seite.Button6, seite.TextBox22), Tuple.Create(seite.Button14, seite.TextBox24),
+                      Tuple.Create(seite.Button17, seite.TextBox9), Tuple.Create(seite.Button8, seite.TextBox27), Tuple.Create(seite.Button12, seite.TextBox27)}
+        For Each fall In faelle
+            Dim alt = fall.Item2.Text
+            fall.Item2.Text = ""
+            Assert.Equal("Fehlerhafte Eingabe!", Meldung(Sub() Klick(fall.Item1)))
+            fall.Item2.Text = alt
+        Next
     End Sub
 
     <Fact>
