@@ -17,8 +17,8 @@ Partial Public Class rondendurchmesser
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         ' Close does not stop this handler, so the new form is still created and shown afterwards.
         Me.Close()
-        Dim hmmm As New Form1
-        hmmm.Show()
+        Dim neu As New Form1
+        neu.Show()
     End Sub
 
 
@@ -29,13 +29,13 @@ Partial Public Class rondendurchmesser
 
     Private Sub Button13_Click(sender As System.Object, e As System.EventArgs) Handles Button13.Click
         Me.Close()
-        Dim hmmm As New stahlblechring
-        hmmm.Show()
+        Dim neu As New stahlblechring
+        neu.Show()
     End Sub
 
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
-        Dim hmmm As New berechnungen
-        hmmm.Show()
+        Dim neu As New berechnungen
+        neu.Show()
 
     End Sub
 
@@ -692,8 +692,8 @@ Partial Public Class rondendurchmesser
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         Me.Close()
-        Dim hmmmm As New ronde
-        hmmmm.Show()
+        Dim neu As New ronde
+        neu.Show()
     End Sub
 
     Private Sub Button17_Click(sender As System.Object, e As System.EventArgs) Handles Button17.Click 'Ovalflachstahl
