@@ -240,7 +240,7 @@ Partial Public Class rondendurchmesser
 
         ' The text is multiplied by 100, the inverse of the per-thickness division used in the
         ' sections.
-        Label158.Text = CStr(TextBox17.Text * 100)
+        Label158.Text = TextBox17.Text * 100
         Label122.Text = TextBox41.Text
 
 
@@ -763,11 +763,11 @@ Partial Public Class rondendurchmesser
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub Button8_Click(sender As System.Object, e As System.EventArgs) Handles Button8.Click
-        ' CStr(CDbl(...)) turns the formatted totals into plain number text for the comparison and
-        ' root below. Non-numeric label text throws here.
+        ' CDbl turns the formatted totals into plain number text for the comparison and root below.
+        ' Non-numeric label text throws here.
         If Not Zahlen("Fehlerhafte Eingabe!", TextBox27) Then Exit Sub
-        TextBox44.Text = CStr(CDbl(Label311.Text))
-        TextBox45.Text = CStr(CDbl(Label312.Text))
+        TextBox44.Text = CDbl(Label311.Text)
+        TextBox45.Text = CDbl(Label312.Text)
         Dim d4 As Double
         Dim d3 As Double
 
