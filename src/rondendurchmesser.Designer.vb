@@ -1321,9 +1321,9 @@ Partial Class rondendurchmesser
         'Label297
         '
         Me.Label297.AutoSize = True
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
+        Me.InitializeComponentSummen()
+        Me.InitializeComponentRueckrechnung()
+        Me.InitializeComponentKoerper()
 
     End Sub
 

@@ -5,7 +5,7 @@ Partial Class rondendurchmesser
     'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
     'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeComponentRueckrechnung()
         Me.Label63.Location = New System.Drawing.Point(181, 124)
         Me.Label63.Name = "Label63"
         Me.Label63.Size = New System.Drawing.Size(26, 13)
